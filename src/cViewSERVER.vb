@@ -5,7 +5,6 @@ Imports System.IO
 Imports Chelsea.StaticChelsea
 Partial Public Class frmcViewMain
     Inherits System.Windows.Forms.Form
-    Private DataDir As String
     Private xRemoteUsers As cViewCLASS.clsUsers
     Friend WithEvents mnuWriteEventLogs As System.Windows.Forms.MenuItem
     Friend WithEvents sbRemote As System.Windows.Forms.StatusBar
@@ -66,7 +65,7 @@ Partial Public Class frmcViewMain
                 MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Remote Licenses")
             End If
         End If
-        sbRemote.Text = "License: " & RMain.xmlServer.LicenseName
+        sbLicense.Text = "License: " & RMain.xmlServer.LicenseName
         SaveAppKey("Scheduler", "cViewSERVER")
         'Save remote log events in folder 
         SaveAppKey("LogFolder", RMain.xmlServer.ServerDir & "\Remote")

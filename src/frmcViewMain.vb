@@ -11,6 +11,11 @@ Partial Public Class frmcViewMain
 
 #Region " Windows Form Designer generated code "
 
+  Public Sub New()
+    MyBase.New()
+    InitializeComponent()
+  End Sub
+
   ''' <summary>
   ''' Controls declared WithEvents can be bound with Handles clauses. Assigning a new instance to
   ''' one of these fields moves those handlers to the new instance, and the old control no longer
