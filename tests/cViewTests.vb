@@ -53,6 +53,38 @@ Public Class cViewTests
     End Sub
 
     <Fact>
+    Public Sub LoadServerFillsTreeStatusBarAndRegistry()
+        RMain.AppDir = NewFolder()
+        Dim sDir As String = NewFolder()
+        Dim FName As String = WriteFile(sDir, "cView.xml", _
+            "<Schedule Application=""cViewSERVER"" WriteEventFiles=""True""><Report Name=""Daily sales""/><Report Name=""Weekly stock""/></Schedule>")
+        WriteFile(sDir, "Users.xml", "<UserDoc LicenseCount=""2""><User Name=""ann""/><User Name=""bob""/></UserDoc>")
+        WriteFile(sDir, "History.xml", "<History><Run Name=""Daily sales"" Date=""2026-12-01 06:00""/></History>")
+        RMain.xRemoteLicense = LicenseFile("<Product Name=""cViewSERVER"" Code=""S1"" Expires=""2001-01-01""/>")
+        Dim fMain As New frmcViewMain
+
+        GetType(frmcViewMain).GetMethod("LoadServer", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fMain, {FName})
+
+        Assert.Equal("License: Acme Ltd", fMain.sbLicense.Text)
+        Assert.True(fMain.mnuExpired.Visible)
+        Dim nServer As TreeNode = fMain.tvSchedule.Nodes(0)
+        Assert.Equal({"Daily sales", "Weekly stock"}, nServer.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+        Assert.Equal("Daily sales 2026-12-01 06:00", nServer.Nodes(1).Nodes(0).Text)
+        Assert.True(fMain.mnuWriteEventLogs.Checked)
+        Assert.Equal(FName, Chelsea.StaticChelsea.GetUserReg("Software\Chelsea Technologies\cViewREMOTE\System", "Server"))
+    End Sub
+
+    <Fact>
+    Public Sub ForeignFileLoadsAsEmptySchedule()
+        Dim sDir As String = NewFolder()
+        For Each FName As String In {WriteFile(sDir, "notes.txt", "not xml <"), WriteFile(sDir, "other.xml", "<UserDoc Application=""cViewSERVER""/>")}
+            Dim xSchedule As New clsSchedule
+            xSchedule.LoadFile(FName, "Schedule")
+            Assert.Equal("", xSchedule.GetApplicationTag())
+        Next
+    End Sub
+
+    <Fact>
     Public Sub GetConfigFileReadsNamedValueElseEmpty()
         Dim sFile As String = WriteFile(NewFolder(), "cViewSERVER.cfg", "Other=x" & vbCrLf & "DataFolder = /srv/data" & vbCrLf)
         Assert.Equal("/srv/data", Chelsea.StaticChelsea.GetConfigFile(sFile, "DataFolder"))
