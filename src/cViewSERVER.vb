@@ -189,8 +189,7 @@ Partial Public Class frmcViewMain
                     "")
                     HideMenus(True)
                     LoadServer(RMain.AppDir & "\cView.xml")
-                End If
-                If File.Exists(DataDir & "\cView.xml") Then
+                ElseIf File.Exists(DataDir & "\cView.xml") Then
                     LoadGridRow( _
                     "Autorun", _
                     "Will Open cView.xml file in the data folder", _
