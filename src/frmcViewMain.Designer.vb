@@ -140,7 +140,7 @@ Partial Public Class frmcViewMain
         Me.mnuAddLog = New System.Windows.Forms.MenuItem
         Me.mnuPurgeLog = New System.Windows.Forms.MenuItem
         Me.mnuSendStats = New System.Windows.Forms.MenuItem
-        Me.mnuSetTackTrace = New System.Windows.Forms.MenuItem
+        Me.mnuSetStackTrace = New System.Windows.Forms.MenuItem
         Me.mnuShowDrives = New System.Windows.Forms.MenuItem
         Me.mnuSaveDiagnostics = New System.Windows.Forms.MenuItem
         Me.mnuTestBar = New System.Windows.Forms.MenuItem
@@ -810,7 +810,7 @@ Partial Public Class frmcViewMain
         'mnuTest
         '
         Me.mnuTest.Index = 10
-        Me.mnuTest.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuTestProcessServer, Me.mnuTestProcessSchedule, Me.mnuShowIcons, Me.mnuRebuildUsers, Me.mnuProcessMail, Me.mnuPurgeBackup, Me.mnuAddLog, Me.mnuPurgeLog, Me.mnuGetBlackList, Me.mnuSendStats, Me.mnuSetTackTrace, Me.mnuShowDrives, Me.mnuSaveDiagnostics, Me.mnuTestBar, Me.mnuHideTestMenu})
+        Me.mnuTest.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuTestProcessServer, Me.mnuTestProcessSchedule, Me.mnuShowIcons, Me.mnuRebuildUsers, Me.mnuProcessMail, Me.mnuPurgeBackup, Me.mnuAddLog, Me.mnuPurgeLog, Me.mnuGetBlackList, Me.mnuSendStats, Me.mnuSetStackTrace, Me.mnuShowDrives, Me.mnuSaveDiagnostics, Me.mnuTestBar, Me.mnuHideTestMenu})
         Me.mnuTest.Text = "Test"
         Me.mnuTest.Visible = False
         '
@@ -859,10 +859,10 @@ Partial Public Class frmcViewMain
         Me.mnuSendStats.Index = 9
         Me.mnuSendStats.Text = "Send Stats"
         '
-        'mnuSetTackTrace
+        'mnuSetStackTrace
         '
-        Me.mnuSetTackTrace.Index = 10
-        Me.mnuSetTackTrace.Text = "Set StackTrace"
+        Me.mnuSetStackTrace.Index = 10
+        Me.mnuSetStackTrace.Text = "Set StackTrace"
         '
         'mnuShowDrives
         '

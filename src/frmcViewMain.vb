@@ -173,7 +173,7 @@ Partial Public Class frmcViewMain
   Friend WithEvents mnuSaveDiagnostics As System.Windows.Forms.MenuItem
   Friend WithEvents mnuInsertApplication As System.Windows.Forms.MenuItem
   Friend WithEvents mnuInsertBar As System.Windows.Forms.MenuItem
-  Friend WithEvents mnuSetTackTrace As System.Windows.Forms.MenuItem
+  Friend WithEvents mnuSetStackTrace As System.Windows.Forms.MenuItem
   Friend WithEvents mnuRunNow As System.Windows.Forms.MenuItem
   Friend WithEvents mnuInsertTableMap As System.Windows.Forms.MenuItem
   ''' <summary>
