@@ -25,7 +25,7 @@ Partial Public Class frmcViewMain
         Select Case RMain.xmlServer.GetApplicationTag.ToLower
             Case Is = "cviewserver", "cviewmanager"
             Case Else
-                MsgBox("That is not a valid schedule database file", 16, "Invalid Schedule")
+                MsgBox("That is not a valid schedule database file", MsgBoxStyle.Critical, "Invalid Schedule")
                 RMain.xmlServer = Nothing
                 Exit Sub
 
